@@ -1,0 +1,9 @@
+namespace Bingo
+{
+    enum Difficult
+    {
+        Normal,
+        Hyper,
+        Another,
+    }
+}
