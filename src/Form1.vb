@@ -72,7 +72,7 @@ Public Class Form1
         lblB2.Text = list(2)
         lblB3.Text = list(11)
         lblB4.Text = list(13)
-        lblB5.Text = list(15)
+        lblB5.Text = list(14)
     End Sub
 End Class
 End Namespace

@@ -14,4 +14,30 @@ Public Class Form1Tests
             Assert.Equal("B 2", Find(form, "txtBallPick").Text)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub NewGameDealsBColumnThenPicksEachBallOnce()
+        Using form As New Bingo.Form1()
+            form.Show()
+            Find(form, "txtBallPick").Text = "B 1"
+            CType(Find(form, "btnNewGame"), Button).PerformClick()
+            Assert.Equal("", Find(form, "txtBallPick").Text)
+            Dim card As New HashSet(Of Integer)
+            For row = 1 To 5
+                Dim value = CInt(Find(form, "lblB" & row).Text)
+                Assert.InRange(value, 1, 75)
+                card.Add(value)
+            Next
+            Assert.Equal(5, card.Count)
+            Dim seen As New HashSet(Of Integer)
+            For i = 1 To 75
+                CType(Find(form, "btnNumber"), Button).PerformClick()
+                Dim ball = Find(form, "txtBallPick").Text.Split(" "c)
+                Dim number = CInt(ball(1))
+                Assert.Equal("BINGO".Substring((number - 1) \ 15, 1), ball(0))
+                seen.Add(number)
+            Next
+            Assert.Equal(75, seen.Count)
+        End Using
+    End Sub
 End Class
