@@ -13,8 +13,9 @@ Public Class Form1
     End Sub
 
     Private Sub btnNumber_Click(sender As Object, e As EventArgs) Handles btnNumber.Click
-        ' Increment first, so after a new game sets count to 0 the first click shows slot 1.
-        count += 1
+        ' Increment first, so after a new game sets count to 0 the first click shows slot 1;
+        ' stop at slot 75, so clicks after the last ball keep showing it.
+        If count < 75 Then count += 1
         txtBallPick.Text = rarray(count)
     End Sub
 

@@ -38,6 +38,9 @@ Public Class Form1Tests
                 seen.Add(number)
             Next
             Assert.Equal(75, seen.Count)
+            Dim last = Find(form, "txtBallPick").Text
+            CType(Find(form, "btnNumber"), Button).PerformClick()
+            Assert.Equal(last, Find(form, "txtBallPick").Text)
         End Using
     End Sub
 End Class
