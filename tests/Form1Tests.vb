@@ -29,9 +29,10 @@ Public Class Form1Tests
                 card.Add(value)
             Next
             Assert.Equal(5, card.Count)
+            Dim pick = CType(Find(form, "btnNumber"), Button)
             Dim seen As New HashSet(Of Integer)
             For i = 1 To 75
-                CType(Find(form, "btnNumber"), Button).PerformClick()
+                pick.PerformClick()
                 Dim ball = Find(form, "txtBallPick").Text.Split(" "c)
                 Dim number = CInt(ball(1))
                 Assert.Equal("BINGO".Substring((number - 1) \ 15, 1), ball(0))
@@ -39,7 +40,7 @@ Public Class Form1Tests
             Next
             Assert.Equal(75, seen.Count)
             Dim last = Find(form, "txtBallPick").Text
-            CType(Find(form, "btnNumber"), Button).PerformClick()
+            pick.PerformClick()
             Assert.Equal(last, Find(form, "txtBallPick").Text)
         End Using
     End Sub
